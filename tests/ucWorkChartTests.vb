@@ -64,10 +64,7 @@ Public Class ucWorkChartTests
         Dim chart As New ucWorkChart
         Using host As Form = ShowOnForm(chart)
             For Each entry As String In {"25", "1.2.3"}
-                host.ActiveControl = chart.txtTues4
-                chart.txtTues4.Text = entry
-
-                Dim shown As String = MessageShownBy(host, Sub() host.ActiveControl = chart.txtWed4)
+                Dim shown As String = MessageShownBy(host, Sub() TypeInto(host, chart.txtTues4, entry, chart.txtWed4))
 
                 Assert.Equal("Enter a number that is less than 25.", shown)
                 Assert.Equal("0", chart.txtTues4.Text)
