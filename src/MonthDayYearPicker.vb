@@ -26,8 +26,8 @@ Partial Public Class MonthDayYearPicker
 
         Dim i As Integer
 
-        ' Inclusive range gives 116 entries, added as Integer values rather than text.
-        For i = 1900 To 2015
+        ' Inclusive range from 1900 to this year, added as Integer values rather than text.
+        For i = 1900 To Date.Today.Year
             cmbYear.Items.Add(i)
         Next i
 
@@ -60,7 +60,7 @@ Partial Public Class MonthDayYearPicker
         If cmbMonth.SelectedItem = "February" Then
             cmbDay.Enabled = True
             cmbDay.Items.Clear()
-            For i = 1 To 28
+            For i = 1 To 29
                 cmbDay.Items.Add(i)
             Next i
         End If

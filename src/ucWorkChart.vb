@@ -471,8 +471,10 @@ Public Class ucWorkChart
             txtTotalPay1.Text = TotalPay1.ToString
             CalculateMonthlyData()
         Else
-            ' Putting "0" back keeps this box parseable for later week and month sums.
+            ' Putting "0" back keeps this box parseable; running this handler again sums the
+            ' week and the month with it.
             CType(sender, TextBox).Text = "0"
+            AddTotalPayWeek1(sender, e)
             MessageBox.Show("Enter a number that is less than 25.")
         End If
 
@@ -487,6 +489,7 @@ Public Class ucWorkChart
             CalculateMonthlyData()
         Else
             CType(sender, TextBox).Text = "0"
+            AddTotalPayWeek2(sender, e)
             MessageBox.Show("Enter a number that is less than 25.")
         End If
 
@@ -501,6 +504,7 @@ Public Class ucWorkChart
             CalculateMonthlyData()
         Else
             CType(sender, TextBox).Text = "0"
+            AddTotalPayWeek3(sender, e)
             MessageBox.Show("Enter a number that is less than 25.")
         End If
 
@@ -515,6 +519,7 @@ Public Class ucWorkChart
             CalculateMonthlyData()
         Else
             CType(sender, TextBox).Text = "0"
+            AddTotalPayWeek4(sender, e)
             MessageBox.Show("Enter a number that is less than 25.")
         End If
 
@@ -529,6 +534,7 @@ Public Class ucWorkChart
             CalculateMonthlyData()
         Else
             CType(sender, TextBox).Text = "0"
+            AddTotalPayWeek5(sender, e)
             MessageBox.Show("Enter a number that is less than 25.")
         End If
 

@@ -9,16 +9,17 @@ Public Class MonthDayYearPickerTests
             Assert.Equal(12, picker.cmbMonth.Items.Count)
             Assert.Equal("January", picker.cmbMonth.Items(0))
             Assert.Equal("December", picker.cmbMonth.Items(11))
-            Assert.Equal(116, picker.cmbYear.Items.Count)
+            Assert.Equal(Date.Today.Year - 1899, picker.cmbYear.Items.Count)
             Assert.Equal(1900, picker.cmbYear.Items(0))
-            Assert.Equal(2015, picker.cmbYear.Items(115))
+            Assert.Equal(Date.Today.Year, picker.cmbYear.Items(Date.Today.Year - 1900))
             Assert.False(picker.cmbDay.Enabled)
 
             picker.cmbMonth.SelectedItem = "February"
 
             Assert.True(picker.cmbDay.Enabled)
-            Assert.Equal(28, picker.cmbDay.Items.Count)
-            Assert.Equal(28, picker.cmbDay.Items(27))
+            ' The leap day can be chosen.
+            Assert.Equal(29, picker.cmbDay.Items.Count)
+            Assert.Equal(29, picker.cmbDay.Items(28))
         End Using
     End Sub
 

@@ -60,14 +60,21 @@ Public Class ucWorkChartTests
     End Sub
 
     <Fact>
-    Public Sub LeavingADayBoxWithTooManyHoursOrNoNumberPutsZeroBack()
+    Public Sub LeavingADayBoxWithTooManyHoursOrNoNumberPutsZeroBackAndSumsAgain()
         Dim chart As New ucWorkChart
         Using host As Form = ShowOnForm(chart)
+            TypeInto(host, chart.txtMon4, "2", chart.txtWed5)
             For Each entry As String In {"25", "1.2.3"}
-                Dim shown As String = MessageShownBy(host, Sub() TypeInto(host, chart.txtTues4, entry, chart.txtWed4))
+                TypeInto(host, chart.txtTues4, "6", chart.txtWed5)
+                Dim shown As String = MessageShownBy(host, Sub() TypeInto(host, chart.txtTues4, entry, chart.txtWed5))
 
                 Assert.Equal("Enter a number that is less than 25.", shown)
                 Assert.Equal("0", chart.txtTues4.Text)
+                ' The week and the month are summed again without the hours that were replaced.
+                Assert.Equal("10", chart.txtTotalPay4.Text)
+                Assert.Equal(10, chart.TotalPay4)
+                Assert.Equal("2", chart.txtMonthlyHours.Text)
+                Assert.Equal("10", chart.txtMonthlyPay.Text)
             Next
         End Using
     End Sub
