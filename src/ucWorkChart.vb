@@ -203,10 +203,10 @@ Public Class ucWorkChart
         Dim firstSunday As Integer = FindFirstSunday(year, month)
         Dim arrDates() As String
 
-        arrDates = CType(FindDates(firstSunday, DateTime.DaysInMonth(year, month)).Clone, String())
+        arrDates = FindDates(firstSunday, DateTime.DaysInMonth(year, month))
 
         ' Change the month represented with a number into its name
-        Dim strMonth As String = MonthAC.Month.MonthByString(Short.Parse(CStr(month)))
+        Dim strMonth As String = MonthAC.Month.MonthByString(CShort(month))
         lblMonthYear.Text = strMonth & "  " & year.ToString
 
         txtWeek1.Text = month.ToString & "/" & arrDates(0)
@@ -216,9 +216,6 @@ Public Class ucWorkChart
         ' In VB a Nothing string compares equal to "", so week five is blanked when the month has
         ' only four Sundays.
         If arrDates(4) <> "" Then txtWeek5.Text = month.ToString & "/" & arrDates(4) Else txtWeek5.Text = ""
-
-
-        Return
 
     End Sub
 
