@@ -293,18 +293,18 @@ Public Class ucWorkChart
     Private Sub CreateXMLDocument(ByVal fileName As String)
         'Create an xml file to contain the workperiod data
         Dim objWriter As New Xml.XmlTextWriter(fileName, System.Text.Encoding.UTF8)
-        Dim intWeekCounter As Integer
+        Dim intMonthCounter As Integer
 
-        objWriter.Formatting() = Xml.Formatting.Indented
-        objWriter.Indentation() = 2
-        objWriter.QuoteChar() = ControlChars.Quote
+        objWriter.Formatting = Xml.Formatting.Indented
+        objWriter.Indentation = 2
+        objWriter.QuoteChar = ControlChars.Quote
         ' True writes standalone="yes" in the XML declaration.
         objWriter.WriteStartDocument(True)
         objWriter.WriteStartElement("WorkHistory")     'write the document root element
 
-        For intWeekCounter = 1 To 12
+        For intMonthCounter = 1 To 12
             objWriter.WriteStartElement("Month")    'add the record
-            objWriter.WriteAttributeString("value", intWeekCounter.ToString) 'set the attributes
+            objWriter.WriteAttributeString("value", intMonthCounter.ToString) 'set the attributes
             objWriter.WriteAttributeString("week", 0)
             objWriter.WriteElementString("Sun", 0)
             objWriter.WriteElementString("Mon", 0)
