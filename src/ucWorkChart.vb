@@ -383,8 +383,6 @@ Public Class ucWorkChart
 
         Catch ex As System.Exception
             MessageBox.Show("Number or decimal was not entered")
-        Finally
-
         End Try
 
     End Sub
