@@ -6,137 +6,137 @@ Imports System.Text.RegularExpressions
 ''' </summary>
 Public Class ucWorkChart
 
-    Private dblRate As Single
-    Private dblTotalPay1 As Single
-    Private dblTotalHours1 As Single
-    Private dblTotalPay2 As Single      ' This contains the total pay for a given week
-    Private dblTotalHours2 As Single
-    Private dblTotalPay3 As Single      ' This contains the total pay for a given week
-    Private dblTotalHours3 As Single
-    Private dblTotalPay4 As Single      ' This contains the total pay for a given week
-    Private dblTotalHours4 As Single
-    Private dblTotalPay5 As Single
-    Private dblTotalHours5 As Single
-    Private dblMonthlyHours As Single
-    Private dblMonthlyPay As Single
+    Private sngRate As Single
+    Private sngTotalPay1 As Single
+    Private sngTotalHours1 As Single
+    Private sngTotalPay2 As Single      ' This contains the total pay for a given week
+    Private sngTotalHours2 As Single
+    Private sngTotalPay3 As Single      ' This contains the total pay for a given week
+    Private sngTotalHours3 As Single
+    Private sngTotalPay4 As Single      ' This contains the total pay for a given week
+    Private sngTotalHours4 As Single
+    Private sngTotalPay5 As Single
+    Private sngTotalHours5 As Single
+    Private sngMonthlyHours As Single
+    Private sngMonthlyPay As Single
 
     ''' <summary>
     ''' Hourly rate used for every weekly and monthly pay figure.
     ''' </summary>
     Public Property Rate() As Single
         Get
-            Return dblRate
+            Return sngRate
         End Get
         Set(ByVal Value As Single)
-            dblRate = Value
+            sngRate = Value
         End Set
     End Property
 
     Public Property TotalPay1() As Single
         Get
-            Return dblTotalPay1
+            Return sngTotalPay1
         End Get
         Set(ByVal Value As Single)
-            dblTotalPay1 = Value
+            sngTotalPay1 = Value
         End Set
     End Property
 
     Public Property TotalHours1() As Single
         Get
-            Return dblTotalHours1
+            Return sngTotalHours1
         End Get
         Set(ByVal Value As Single)
-            dblTotalHours1 = Value
+            sngTotalHours1 = Value
         End Set
     End Property
 
     Public Property TotalPay2() As Single
         Get
-            Return dblTotalPay2
+            Return sngTotalPay2
         End Get
         Set(ByVal Value As Single)
-            dblTotalPay2 = Value
+            sngTotalPay2 = Value
         End Set
     End Property
 
     Public Property TotalHours2() As Single
         Get
-            Return dblTotalHours2
+            Return sngTotalHours2
         End Get
         Set(ByVal Value As Single)
-            dblTotalHours2 = Value
+            sngTotalHours2 = Value
         End Set
     End Property
 
     Public Property TotalPay3() As Single
         Get
-            Return dblTotalPay3
+            Return sngTotalPay3
         End Get
         Set(ByVal Value As Single)
-            dblTotalPay3 = Value
+            sngTotalPay3 = Value
         End Set
     End Property
 
     Public Property TotalHours3() As Single
         Get
-            Return dblTotalHours3
+            Return sngTotalHours3
         End Get
         Set(ByVal Value As Single)
-            dblTotalHours3 = Value
+            sngTotalHours3 = Value
         End Set
     End Property
 
     Public Property TotalPay4() As Single
         Get
-            Return dblTotalPay4
+            Return sngTotalPay4
         End Get
         Set(ByVal Value As Single)
-            dblTotalPay4 = Value
+            sngTotalPay4 = Value
         End Set
     End Property
 
     Public Property TotalHours4() As Single
         Get
-            Return dblTotalHours4
+            Return sngTotalHours4
         End Get
         Set(ByVal Value As Single)
-            dblTotalHours4 = Value
+            sngTotalHours4 = Value
         End Set
     End Property
 
     Public Property TotalPay5() As Single
         Get
-            Return dblTotalPay5
+            Return sngTotalPay5
         End Get
         Set(ByVal Value As Single)
-            dblTotalPay5 = Value
+            sngTotalPay5 = Value
         End Set
     End Property
 
     Public Property TotalHours5() As Single
         Get
-            Return dblTotalHours5
+            Return sngTotalHours5
         End Get
         Set(ByVal Value As Single)
-            dblTotalHours5 = Value
+            sngTotalHours5 = Value
         End Set
     End Property
 
     Public Property MonthlyHours() As Single
         Get
-            Return dblMonthlyHours
+            Return sngMonthlyHours
         End Get
         Set(ByVal Value As Single)
-            dblMonthlyHours = Value
+            sngMonthlyHours = Value
         End Set
     End Property
 
     Public Property MonthlyPay() As Single
         Get
-            Return dblMonthlyPay
+            Return sngMonthlyPay
         End Get
         Set(ByVal Value As Single)
-            dblMonthlyPay = Value
+            sngMonthlyPay = Value
         End Set
     End Property
 
