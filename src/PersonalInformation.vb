@@ -20,15 +20,15 @@ Public Class PersonalInformation
     Private Sub PersonalInformation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Each AddHandler adds another subscription, so these lines must run only once per
         ' control.
-        AddHandler Me.txtFirst.Enter, AddressOf Funtions.EnterSelectAll
-        AddHandler Me.txtMiddle.Enter, AddressOf Funtions.EnterSelectAll
-        AddHandler Me.txtLast.Enter, AddressOf Funtions.EnterSelectAll
-        AddHandler Me.txtSoc1.Enter, AddressOf Funtions.EnterSelectAll
-        AddHandler Me.txtSoc2.Enter, AddressOf Funtions.EnterSelectAll
-        AddHandler Me.txtSoc3.Enter, AddressOf Funtions.EnterSelectAll
-        AddHandler Me.txtSoc1.KeyPress, AddressOf Funtions.DigitOnly
-        AddHandler Me.txtSoc2.KeyPress, AddressOf Funtions.DigitOnly
-        AddHandler Me.txtSoc3.KeyPress, AddressOf Funtions.DigitOnly
+        AddHandler Me.txtFirst.Enter, AddressOf Functions.EnterSelectAll
+        AddHandler Me.txtMiddle.Enter, AddressOf Functions.EnterSelectAll
+        AddHandler Me.txtLast.Enter, AddressOf Functions.EnterSelectAll
+        AddHandler Me.txtSoc1.Enter, AddressOf Functions.EnterSelectAll
+        AddHandler Me.txtSoc2.Enter, AddressOf Functions.EnterSelectAll
+        AddHandler Me.txtSoc3.Enter, AddressOf Functions.EnterSelectAll
+        AddHandler Me.txtSoc1.KeyPress, AddressOf Functions.DigitOnly
+        AddHandler Me.txtSoc2.KeyPress, AddressOf Functions.DigitOnly
+        AddHandler Me.txtSoc3.KeyPress, AddressOf Functions.DigitOnly
     End Sub
 
     Private Sub txtSoc1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSoc1.TextChanged

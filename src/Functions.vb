@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Handlers that PersonalInformation attaches to its text boxes in Load.
 ''' </summary>
-Public Module Funtions
+Public Module Functions
 
     ''' <summary>
     ''' Selecting all the text on entry lets the next keystroke replace the value.
