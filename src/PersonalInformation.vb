@@ -32,17 +32,16 @@ Public Class PersonalInformation
     End Sub
 
     Private Sub txtSoc1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSoc1.TextChanged
-        ' Three matches txtSoc1.MaxLength. This also fires when Text is set from code, which moves
-        ' focus then too.
-        If Me.txtSoc1.Text.Length = 3 Then
+        ' This also fires when Text is set from code, which moves focus then too.
+        If Me.txtSoc1.Text.Length = Me.txtSoc1.MaxLength Then
             Me.txtSoc2.Focus()
         End If
     End Sub
 
     Private Sub txtSoc2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSoc2.TextChanged
-        ' Two matches txtSoc2.MaxLength, so focus moves on once the middle group is full. txtSoc3
-        ' has no such handler because it is the last field.
-        If Me.txtSoc2.Text.Length = 2 Then
+        ' Focus moves on once the middle group is full. txtSoc3 has no such handler because it is
+        ' the last field.
+        If Me.txtSoc2.Text.Length = Me.txtSoc2.MaxLength Then
             Me.txtSoc3.Focus()
         End If
     End Sub
